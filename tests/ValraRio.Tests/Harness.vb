@@ -10,7 +10,11 @@ Imports System.Reflection
 Public MustInherit Class FormsTest
     Implements IDisposable
 
-    Friend Shared ReadOnly Forms As ValraRio.My.MyProject.MyForms = ValraRio.My.MyProject.Forms
+    Friend Shared ReadOnly Property Forms As ValraRio.My.MyProject.MyForms
+        Get
+            Return ValraRio.My.MyProject.Forms
+        End Get
+    End Property
     Friend Shared ReadOnly Settings As ValraRio.My.MySettings = ValraRio.My.MySettings.Default
     Private Const Database As String = "Data Source=127.0.0.1;Initial Catalog=DravoVex;User ID=test;Password=test"
     Private Shared ReadOnly MailLog As String = If(Environment.GetEnvironmentVariable("DRAVOVEX_MAIL_LOG"), "/tmp/dravovex-mail.log")

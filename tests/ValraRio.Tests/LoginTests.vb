@@ -22,3 +22,45 @@ Public Class LoginTests
         Assert.True(Settings.loggedIn)
     End Sub
 End Class
+
+Public Class LoginMistakesTests
+    Inherits FormsTest
+
+    <Theory>
+    <InlineData("", "secret1", "Enter Email")>
+    <InlineData("member", "", "Enter Password")>
+    <InlineData("member", "wrong", "Incorrect Username/Password")>
+    <InlineData("nobody@mail.example", "secret1", "Cannot Connect to DravoVex")>
+    Public Sub EachMistakeShowsItsMessageAndKeepsLoginOpen(ByVal email As String, ByVal password As String, ByVal caption As String)
+        Dim member As String = NewMember("Free", "secret1")
+        Settings.memberID = ""
+        Dim login As ValraRio.Login = Forms.Login
+        login.Show()
+        login.txtEmail.Text = If(email = "member", member, email)
+        login.txtPassword.Text = password
+        Assert.Equal({caption}, Captions(Sub() login.btnOK.PerformClick()))
+        Assert.True(IsOpen("Login"))
+        Assert.False(IsOpen("SendMessage"))
+        Assert.Equal("", Settings.memberID)
+    End Sub
+
+    <Fact>
+    Public Sub ForgotPasswordStoresAndMailsANewPassword()
+        Dim email As String = NewMember("Free", "secret1")
+        Forms.Login.Show()
+        ClickLink(Forms.Login.LinkLabel1)
+        Dim forgot As ValraRio.ForgotPassword = Forms.ForgotPassword
+        Assert.True(IsOpen("ForgotPassword"))
+        Assert.Equal({"Enter Email Address"}, Captions(Sub() forgot.btnSendPassword.PerformClick()))
+
+        forgot.txtEmailAddress.Text = email
+        Dim start As Long = MailLength()
+        Assert.Equal({"Password Sent"}, Captions(Sub() forgot.btnSendPassword.PerformClick()))
+        Dim stored As String = Query("SELECT passwrd FROM Members WHERE Email=@p0", email).Rows(0)(0)
+        Assert.Matches("^[a-z0-9]{5}3743$", stored)
+        Dim mail As String = MailSince(start)
+        Assert.Contains("To: " & email, mail)
+        Assert.Contains("b'" & stored & "'", mail)
+        Assert.False(IsOpen("ForgotPassword"))
+    End Sub
+End Class
