@@ -23,7 +23,7 @@ Public Class MessageSent
     End Sub
 
     Private Sub btnSendAnother_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendAnother.Click
-        Me.Close()
         SendMessage.Show()
+        Me.Close()
     End Sub
 End Class

@@ -6,8 +6,8 @@ Public Class MessageSentFree
     End Sub
 
     Private Sub btnNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNo.Click
-        Me.Close()
         SendMessage.Show()
+        Me.Close()
     End Sub
 
     Private Sub btnYes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnYes.Click
