@@ -23,7 +23,6 @@ Public MustInherit Class FormsTest
     Protected Sub New()
         Settings.firstrun = False
         Settings.loggedIn = True
-        Settings.systemTray = True
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
