@@ -31,10 +31,9 @@ def read_schema():
     return text.replace('(max)', '')
 
 
-def open_database(path):
+def open_database(path, schema):
     new = not os.path.exists(path)
     db = sqlite3.connect(path, isolation_level=None, timeout=10)
-    schema = read_schema()
     if new:
         db.executescript(schema)
     return db
@@ -277,7 +276,7 @@ class Handler(socketserver.BaseRequestHandler):
             self.request.sendall(struct.pack('>BBHHBB', 0x04, status, len(chunk) + 8, 0, i + 1, 0) + chunk)
 
     def handle(self):
-        db = open_database(self.server.db_path)
+        db = open_database(self.server.db_path, self.server.schema)
         try:
             while True:
                 kind, body = self.read_message()
@@ -316,5 +315,6 @@ if __name__ == '__main__':
     args = parser.parse_args()
     with Server(('127.0.0.1', args.port), Handler) as server:
         server.db_path = args.db
+        server.schema = read_schema()
         print('sqlserver stand-in on 127.0.0.1:%d, database %s' % (args.port, args.db), flush=True)
         server.serve_forever()
