@@ -34,11 +34,16 @@ Public Class ForgotPassword
             sqlDa.UpdateCommand = New SqlCommand(sqlSent, connSQL)
             sqlDa.UpdateCommand.Parameters.AddWithValue("@passwrd", tempPassword)
             sqlDa.UpdateCommand.Parameters.AddWithValue("@Email", txtEmailAddress.Text)
-            sqlDa.UpdateCommand.ExecuteNonQuery()
+            If sqlDa.UpdateCommand.ExecuteNonQuery() = 0 Then
+                MessageBox.Show("Invalid Email Address", "Invalid Email", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             connSQL.Close()
             SendEmail(tempPassword)
         Catch ex As Exception
-            MessageBox.Show("Invalid Email Address", "Invalid Email", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Cannot connect to DravoVex website", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            connSQL.Close()
         End Try
 
     End Sub

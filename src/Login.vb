@@ -47,6 +47,8 @@ Public Class Login
             Me.Cursor = Cursors.Default
             MessageBox.Show("Cannot connect to DravoVex website, or invalid username/password.", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
 
+        Finally
+            myConnection.Close()
         End Try
 
     End Sub

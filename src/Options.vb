@@ -12,6 +12,7 @@ Public Class Options
         If My.Settings.memberID = "" Then
             Login.Show()
             Me.Close()
+            Exit Sub
         End If
 
         groupChangePassword.Visible = False
@@ -72,7 +73,9 @@ Public Class Options
             Else
                 If GetPassword() = True Then
                     If txtConfirmPassword.Text = txtNewPassword.Text Then
-                        UpdatePassword()
+                        If UpdatePassword() = False Then
+                            Exit Sub
+                        End If
                         MessageBox.Show("Your password has been updated.", "Password Updated", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Else
                         MessageBox.Show("New password and confirmation don't match." + vbLf + "Please make sure they are the same", "Confirmation Password Doesn't Match", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -122,11 +125,13 @@ Public Class Options
             End While
         Catch ex As Exception
             MessageBox.Show("Cannot connect to DravoVex website", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1)
+        Finally
+            connection.Close()
         End Try
 
     End Function
 
-    Private Sub UpdatePassword()
+    Private Function UpdatePassword() As Boolean
         Dim connection As SqlConnection = New SqlConnection
         Dim command As SqlCommand = New SqlCommand
         Dim adapter As SqlDataAdapter = New SqlDataAdapter
@@ -143,10 +148,13 @@ Public Class Options
 
             adapter.UpdateCommand.ExecuteNonQuery()
             connection.Close()
+            UpdatePassword = True
         Catch ex As Exception
             MessageBox.Show("Error updating password, please contact DravoVex support.", "Error Updating Password", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            connection.Close()
         End Try
 
-    End Sub
+    End Function
 
 End Class

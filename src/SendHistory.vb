@@ -4,6 +4,7 @@ Public Class SendHistory
         If My.Settings.memberID = "" Then
             Login.Show()
             Close()
+            Exit Sub
         End If
         Me.SecureMessagesTableAdapter.Fill(Me.GetSecureMessages.SecureMessages, My.Settings.memberID)
         Dim i As Integer = 0

@@ -50,8 +50,8 @@ Public Class TellAFriend
     Public Function EmailAddressCheck(ByVal emailAddress As String) As Boolean
 
         Dim pattern As String = _
-        "^[a-zA-Z][\w\.-]*[a-zA-Z0-9]@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"
-        Dim emailAddressMatch As Match = Regex.Match(emailAddress, pattern)
+        "^[\w+-]([\w\.+-]*[\w+-])?@[a-zA-Z0-9][\w\.-]*[a-zA-Z0-9]\.[a-zA-Z][a-zA-Z\.]*[a-zA-Z]$"
+        Dim emailAddressMatch As Match = Regex.Match(emailAddress.Trim, pattern)
 
         If emailAddressMatch.Success Then
             EmailAddressCheck = True

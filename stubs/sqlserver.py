@@ -28,6 +28,8 @@ def read_schema():
             COLUMN_TYPES[name.lower()] = (kind.lower(), size.lower())
     # what SQLite lacks: an identity column is its INTEGER PRIMARY KEY, and (max) has no meaning
     text = re.sub(r'int IDENTITY\(1,1\) NOT NULL PRIMARY KEY', 'INTEGER PRIMARY KEY', text)
+    # as in SQL Server, a value longer than its nvarchar(N) column is refused, not kept
+    text = re.sub(r'(\w+) nvarchar\((\d+)\)', r'\1 nvarchar(\2) CHECK (length(\1) <= \2)', text)
     return text.replace('(max)', '')
 
 

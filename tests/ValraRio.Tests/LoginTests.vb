@@ -53,8 +53,12 @@ Public Class LoginMistakesTests
         Assert.True(IsOpen("ForgotPassword"))
         Assert.Equal({"Enter Email Address"}, Captions(Sub() forgot.btnSendPassword.PerformClick()))
 
-        forgot.txtEmailAddress.Text = email
         Dim start As Long = MailLength()
+        forgot.txtEmailAddress.Text = "nobody@mail.example"
+        Assert.Equal({"Invalid Email"}, Captions(Sub() forgot.btnSendPassword.PerformClick()))
+        Assert.Equal("", MailSince(start))
+
+        forgot.txtEmailAddress.Text = email
         Assert.Equal({"Password Sent"}, Captions(Sub() forgot.btnSendPassword.PerformClick()))
         Dim stored As String = Query("SELECT passwrd FROM Members WHERE Email=@p0", email).Rows(0)(0)
         Assert.Matches("^[a-z0-9]{5}3743$", stored)

@@ -30,6 +30,12 @@ Public Class OptionsTests
         Assert.Equal({"Confirmation Password Doesn't Match"}, Captions(Sub() options.btnOK.PerformClick()))
         Assert.Equal("old1", Query("SELECT passwrd FROM Members WHERE Email=@p0", email).Rows(0)(0))
 
+        options.txtNewPassword.Text = New String("n"c, 51)
+        options.txtConfirmPassword.Text = options.txtNewPassword.Text
+        Assert.Equal({"Error Updating Password"}, Captions(Sub() options.btnOK.PerformClick()))
+        Assert.Equal("old1", Query("SELECT passwrd FROM Members WHERE Email=@p0", email).Rows(0)(0))
+
+        options.txtNewPassword.Text = "new1"
         options.txtConfirmPassword.Text = "new1"
         Assert.Equal({"Password Updated", "Options Saved"}, Captions(Sub() options.btnOK.PerformClick()))
         Assert.Equal("new1", Query("SELECT passwrd FROM Members WHERE Email=@p0", email).Rows(0)(0))
@@ -76,18 +82,20 @@ End Class
 Public Class TellAFriendTests
     Inherits FormsTest
 
-    <Fact>
-    Public Sub MailsAValidAddressFromTheMember()
+    <Theory>
+    <InlineData("friend.one@mail.example")>
+    <InlineData(" 7+f@mail.example ")>
+    Public Sub MailsAValidAddressFromTheMember(ByVal address As String)
         Dim email As String = NewMember("Free")
         Dim tell As ValraRio.TellAFriend = Forms.TellAFriend
         tell.Show()
         Assert.StartsWith(email, tell.txtMessage.Text)
-        tell.txtFriendsEmail.Text = "friend.one@mail.example"
+        tell.txtFriendsEmail.Text = address
         Dim start As Long = MailLength()
         Assert.Equal({"Message Sent"}, Captions(Sub() tell.btnSend.PerformClick()))
         Dim mail As String = MailSince(start)
         Assert.Contains("From: " & email, mail)
-        Assert.Contains("To: friend.one@mail.example", mail)
+        Assert.Contains("To: " & address.Trim, mail)
         Assert.False(IsOpen("TellAFriend"))
     End Sub
 
