@@ -40,6 +40,8 @@ Public Class Welcome
         Catch ex As Exception
             MessageBox.Show("Cannot connect to DravoVex website", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             Exit Sub
+        Finally
+            myConnection.Close()
         End Try
 
         If added = 0 Then
