@@ -30,7 +30,7 @@ Partial Class Login
         Me.txtEmail = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.chkStayLoggedIn = New System.Windows.Forms.CheckBox()
-        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
+        Me.linkForgotPassword = New System.Windows.Forms.LinkLabel()
         Me.btnOK = New System.Windows.Forms.Button()
         Me.Panel1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -106,19 +106,19 @@ Partial Class Login
         Me.chkStayLoggedIn.Text = "Keep me logged in"
         Me.chkStayLoggedIn.UseVisualStyleBackColor = False
         '
-        'LinkLabel1
+        'linkForgotPassword
         '
-        Me.LinkLabel1.ActiveLinkColor = System.Drawing.Color.White
-        Me.LinkLabel1.AutoSize = True
-        Me.LinkLabel1.BackColor = System.Drawing.Color.Transparent
-        Me.LinkLabel1.ForeColor = System.Drawing.Color.White
-        Me.LinkLabel1.LinkColor = System.Drawing.Color.Orange
-        Me.LinkLabel1.Location = New System.Drawing.Point(84, 128)
-        Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(85, 13)
-        Me.LinkLabel1.TabIndex = 15
-        Me.LinkLabel1.TabStop = True
-        Me.LinkLabel1.Text = "Forgot password"
+        Me.linkForgotPassword.ActiveLinkColor = System.Drawing.Color.White
+        Me.linkForgotPassword.AutoSize = True
+        Me.linkForgotPassword.BackColor = System.Drawing.Color.Transparent
+        Me.linkForgotPassword.ForeColor = System.Drawing.Color.White
+        Me.linkForgotPassword.LinkColor = System.Drawing.Color.Orange
+        Me.linkForgotPassword.Location = New System.Drawing.Point(84, 128)
+        Me.linkForgotPassword.Name = "linkForgotPassword"
+        Me.linkForgotPassword.Size = New System.Drawing.Size(85, 13)
+        Me.linkForgotPassword.TabIndex = 15
+        Me.linkForgotPassword.TabStop = True
+        Me.linkForgotPassword.Text = "Forgot password"
         '
         'btnOK
         '
@@ -140,7 +140,7 @@ Partial Class Login
         Me.BackgroundImage = My.Resources.back
         Me.ClientSize = New System.Drawing.Size(304, 210)
         Me.Controls.Add(Me.btnOK)
-        Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.linkForgotPassword)
         Me.Controls.Add(Me.chkStayLoggedIn)
         Me.Controls.Add(Me.txtPassword)
         Me.Controls.Add(Me.Label3)
@@ -166,7 +166,7 @@ Partial Class Login
     Friend WithEvents txtEmail As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents chkStayLoggedIn As System.Windows.Forms.CheckBox
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents linkForgotPassword As System.Windows.Forms.LinkLabel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents btnOK As System.Windows.Forms.Button
 End Class

@@ -54,7 +54,7 @@ Public Class Login
     End Sub
 
    
-    Private Sub btnOK_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Me.Cursor = Cursors.WaitCursor
         If txtEmail.Text <> "" Then
             If txtPassword.Text <> "" Then
@@ -69,7 +69,7 @@ Public Class Login
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub linkForgotPassword_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkForgotPassword.LinkClicked
         ForgotPassword.Show()
     End Sub
 

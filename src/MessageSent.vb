@@ -18,7 +18,7 @@ Public Class MessageSent
         End Try
     End Sub
 
-    Private Sub bntOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Application.Exit()
     End Sub
 

@@ -48,7 +48,7 @@ Public Class LoginMistakesTests
     Public Sub ForgotPasswordStoresAndMailsANewPassword()
         Dim email As String = NewMember("Free", "secret1")
         Forms.Login.Show()
-        ClickLink(Forms.Login.LinkLabel1)
+        ClickLink(Forms.Login.linkForgotPassword)
         Dim forgot As ValraRio.ForgotPassword = Forms.ForgotPassword
         Assert.True(IsOpen("ForgotPassword"))
         Assert.Equal({"Enter Email Address"}, Captions(Sub() forgot.btnSendPassword.PerformClick()))
