@@ -18,7 +18,6 @@ Public Class ForgotPassword
     Private Sub UpdatePassword()
 
         Dim connSQL As SqlConnection = New SqlConnection
-        Dim sqlComm As SqlCommand = New SqlCommand
         Dim sqlDa As SqlDataAdapter = New SqlDataAdapter
         Dim sqlSent As String
         Dim tempPassword As String
@@ -28,7 +27,6 @@ Public Class ForgotPassword
         sqlSent = "UPDATE Members SET passwrd=@passwrd WHERE Email=@Email"
 
         Try
-            sqlComm.Connection = connSQL
             connSQL.ConnectionString = "Data Source=sql.hosting.example;Initial Catalog=DravoVex;User ID=appuser;Password=YOUR_DB_PASSWORD"
             connSQL.Open()
             sqlDa.UpdateCommand = New SqlCommand(sqlSent, connSQL)
@@ -72,7 +70,6 @@ Public Class ForgotPassword
             smtp.Port = 25
             smtp.Host = "mail.mailer.example"
 
-            Message = New MailMessage
             Message.From = New MailAddress("Support@filedrop.example")
             Message.To.Add(txtEmailAddress.Text)
             Message.Subject = "DravoVex Password Reset"

@@ -20,11 +20,9 @@ Public Class Login
             myCommand.Parameters.AddWithValue("@Email", txtEmail.Text)
 
             Dim myReader As SqlDataReader = myCommand.ExecuteReader()
-            Dim x As Object
             myReader.Read()
-            x = myReader(0)
 
-            If txtPassword.Text = x Then
+            If txtPassword.Text = myReader(0) Then
                 My.Settings.email = txtEmail.Text
                 My.Settings.planType = myReader(1)
                 My.Settings.memberID = myReader(2)

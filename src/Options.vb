@@ -133,12 +133,10 @@ Public Class Options
 
     Private Function UpdatePassword() As Boolean
         Dim connection As SqlConnection = New SqlConnection
-        Dim command As SqlCommand = New SqlCommand
         Dim adapter As SqlDataAdapter = New SqlDataAdapter
 
         Dim commandString As String = "UPDATE Members SET passwrd=@passwrd WHERE Email=@Email"
         Try
-            command.Connection = connection
             connection.ConnectionString = "Data Source=db.example;Initial Catalog=DravoVex;User ID=<db-user>;Password=<db-password>"
             connection.Open()
 

@@ -7,21 +7,19 @@ Public Class SendHistory
             Exit Sub
         End If
         Me.SecureMessagesTableAdapter.Fill(Me.GetSecureMessages.SecureMessages, My.Settings.memberID)
-        Dim i As Integer = 0
         For Each row As DataGridViewRow In dataGridViewMessages.Rows
             ' Indexes follow the designer column order: 4 and 6 are the hidden Active and Received
             ' values, 5 and 7 their icon columns.
             If row.Cells(4).Value = "1" Then
-                dataGridViewMessages.Rows(i).Cells(5).Value = My.Resources.checkmark
+                row.Cells(5).Value = My.Resources.checkmark
             Else
-                dataGridViewMessages.Rows(i).Cells(5).Value = My.Resources.delete
+                row.Cells(5).Value = My.Resources.delete
             End If
             If row.Cells(6).Value = "1" Then
-                dataGridViewMessages.Rows(i).Cells(7).Value = My.Resources.checkmark
+                row.Cells(7).Value = My.Resources.checkmark
             Else
-                dataGridViewMessages.Rows(i).Cells(7).Value = My.Resources.wait
+                row.Cells(7).Value = My.Resources.wait
             End If
-            i += 1
         Next
         ' Leaves no row highlighted when the window opens.
         dataGridViewMessages.ClearSelection()

@@ -29,7 +29,6 @@ Public Class TellAFriend
             _SmtpClient.Credentials = New System.Net.NetworkCredential("referral@filetransfer.example", "<SMTP_PASSWORD>")
             _SmtpClient.Port = 25
             _SmtpClient.Host = "mail.filetransfer.example"
-            _Message = New System.Net.Mail.MailMessage()
 
             _Message.From = New System.Net.Mail.MailAddress(My.Settings.email)
             _Message.To.Add(txtFriendsEmail.Text)
