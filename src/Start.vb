@@ -2,9 +2,7 @@ Public Class Start
 
 
     Private Sub Start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        If My.Settings.loggedIn = True Then
-
-        Else
+        If My.Settings.loggedIn = False Then
             My.Settings.memberID = ""
         End If
         Try
@@ -16,7 +14,6 @@ Public Class Start
                     Me.Opacity = 0
                 ElseIf My.Settings.loggedIn = False Then
                     Login.Show()
-                    Me.Close()
                     Me.Close()
                 Else
                     Me.Opacity = 0
@@ -39,14 +36,10 @@ Public Class Start
     End Sub
 
     Private Sub VersionChecker_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles versionChecker.DocumentCompleted
-        If versionChecker.DocumentTitle = Me.ProductVersion Then
-
-        Else
+        If versionChecker.DocumentTitle <> Me.ProductVersion Then
             Dim result As DialogResult = MessageBox.Show("An updated verion of DravoVex is available, would you like to download this update now?", "DravoVex Update", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             If result = DialogResult.Yes Then
                 Process.Start("https://www.filetransfer.example/update.html")
-            Else
-
             End If
         End If
     End Sub
