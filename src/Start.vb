@@ -21,11 +21,11 @@ Public Class Start
                     Me.Close()
                 End If
             Else
-                MessageBox.Show("Unable to connect to the DravoVex servers." & Chr(10) & "Please Ensure you have a network connection.", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("Unable to connect to the DravoVex servers." & vbLf & "Please Ensure you have a network connection.", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Application.Exit()
             End If
         Catch ex As Exception
-            MessageBox.Show("Unable to connect to the DravoVex servers." & Chr(10) & "Please Ensure you have a network connection.", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Unable to connect to the DravoVex servers." & vbLf & "Please Ensure you have a network connection.", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Exit()
         End Try
 

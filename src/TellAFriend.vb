@@ -36,7 +36,7 @@ Public Class TellAFriend
             _Message.IsBodyHtml = True
             _Message.Body = "<table style='width: 500px; font-size: 12pt; color: #5C87C6; font-family: Arial, Helvetiva, Sans-Serif; '><tr><td style='font-family: Arial, Helvetica, sans-serif;font-size:12pt;font-weight: bold;'>Sending Large Files Made Easy<br /></td></tr><tr><td><div style='padding: 5px; border: medium solid #808080; width: 300px; color: #333333; font-family: Arial, Helvetica, sans-serif; font-size: 10pt;'><br/>" + System.Net.WebUtility.HtmlEncode(txtMessage.Text) + "<br/><br/>You may download DravoVex for Free at: <a href='http://www.filetransfer.example'>http://www.filetransfer.example</a><br/></td><br /></tr><tr><td><a href='http://www.filetransfer.example'><img src='http://www.filetransfer.example/images/logo_small.png' alt='DravoVex' border='0'/></a><br/></td></tr></table>"
             _SmtpClient.Send(_Message)
-            MessageBox.Show("Your message has been sent successfully." & Chr(10) & "Thank you for spreading the word about DravoVex", "Message Sent", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("Your message has been sent successfully." & vbLf & "Thank you for spreading the word about DravoVex", "Message Sent", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
         Catch ex As Exception
             MsgBox("Error sending email, please try again later.")
