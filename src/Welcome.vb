@@ -36,7 +36,6 @@ Public Class Welcome
             myCommand.Parameters.AddWithValue("@ReportingServer", "")
             myCommand.Parameters.AddWithValue("@Active", "1")
             added = myCommand.ExecuteNonQuery()
-            myConnection.Close()
         Catch ex As Exception
             MessageBox.Show("Cannot connect to DravoVex website", "Cannot Connect to DravoVex", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
             Exit Sub
